@@ -1,0 +1,36 @@
+Public Class frmAsentajat
+
+    Private Sub TblAsentajatBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblAsentajatBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit push the cell still being edited into the row; without them Update
+        ' misses that last change.
+        Me.Validate()
+        Me.TblAsentajatBindingSource.EndEdit()
+        Me.TblAsentajatTableAdapter.Update(Me.WelneVan2DataSet.tblAsentajat)
+
+    End Sub
+
+    Private Sub frmAsentajat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblAsentajatTableAdapter.Fill(Me.WelneVan2DataSet.tblAsentajat)
+        Me.Left = frmMDIpää.Left + 40
+        Me.Top = frmMDIpää.Top + 60
+
+    End Sub
+
+    Private Sub btnTunnit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTunnit.Click
+
+        Try
+
+            ' CurrentRow is Nothing when the grid has no rows; the exception is caught below.
+            Dim nRivi As Integer = TblAsentajatDataGridView.CurrentRow.Index
+
+            Asentaja = Convert.ToString(TblAsentajatDataGridView.Item(0, nRivi).Value)
+
+            frmAsentajanTunnit.ShowDialog()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "btnTunnit_Click")
+        End Try
+
+    End Sub
+
+End Class

@@ -1,0 +1,18 @@
+Public Class frmAsiakasRekisteri
+
+    Private Sub frmAsiakasRekisteri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblAsiakkaatTableAdapter.Fill(Me.DataSet1.tblAsiakkaat)
+        ' Opens 40 px right and 60 px below that form.
+        Me.Left = My.Forms.frmMDIpää.Left + 40
+        Me.Top = My.Forms.frmMDIpää.Top + 60
+
+    End Sub
+
+    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+        Me.Validate()
+        ' Without EndEdit, the row still being edited is left out of Update.
+        Me.TblAsiakkaatBindingSource.EndEdit()
+        Me.TblAsiakkaatTableAdapter.Update(Me.DataSet1.tblAsiakkaat)
+
+    End Sub
+End Class
