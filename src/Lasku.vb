@@ -1,0 +1,6 @@
+Module Lasku
+
+    ' Valitun laskun Rivi (tblLaskut)
+    Public LaskuRivi As Integer
+
+End Module
