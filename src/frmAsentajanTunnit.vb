@@ -2,7 +2,8 @@ Imports Microsoft.Reporting.WinForms
 Public Class frmAsentajanTunnit
 
     Private Sub frmAsentajanTunnit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' No Fill runs here; the report shows only rows already in WelneVan2DataSet.
+        ' The chosen driver's rows (Asentaja, set by frmAsentajat) are filled before the report renders.
+        Me.AsentajanTunnitTableAdapter.Fill(Me.WelneVan2DataSet.AsentajanTunnit, Asentaja)
         Me.ReportViewer1.RefreshReport()
 
         'asetetaan uusin lomake sopivasti

@@ -10,7 +10,10 @@ Public Class frmAsentajat
     End Sub
 
     Private Sub frmAsentajat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the grid shows rows filled after it is bound only once it is bound again.
+        Me.TblAsentajatDataGridView.DataSource = Nothing
         Me.TblAsentajatTableAdapter.Fill(Me.WelneVan2DataSet.tblAsentajat)
+        Me.TblAsentajatDataGridView.DataSource = Me.TblAsentajatBindingSource
         Me.Left = frmMDIpää.Left + 40
         Me.Top = frmMDIpää.Top + 60
 

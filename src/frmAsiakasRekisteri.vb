@@ -1,7 +1,10 @@
 Public Class frmAsiakasRekisteri
 
     Private Sub frmAsiakasRekisteri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the grid shows rows filled after it is bound only once it is bound again.
+        Me.TblAsiakkaatDataGridView.DataSource = Nothing
         Me.TblAsiakkaatTableAdapter.Fill(Me.DataSet1.tblAsiakkaat)
+        Me.TblAsiakkaatDataGridView.DataSource = Me.TblAsiakkaatBindingSource
         ' Opens 40 px right and 60 px below that form.
         Me.Left = My.Forms.frmMDIpää.Left + 40
         Me.Top = My.Forms.frmMDIpää.Top + 60

@@ -122,7 +122,6 @@ Partial Class frmMDIpää
         '
         'cboLasku
         '
-        Me.cboLasku.DataSource = Me.TblLaskutBindingSource
         Me.cboLasku.DisplayMember = "Laskunumero"
         Me.cboLasku.ValueMember = "Rivi"
         Me.cboLasku.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

@@ -4,6 +4,7 @@ Public Class frmMDIpää
         Me.TblYritysTableAdapter.Fill(Me.DataSet1.tblYritys)
         Me.TblAsiakkaatTableAdapter.Fill(Me.DataSet1.tblAsiakkaat)
         Me.TblLaskutTableAdapter.Fill(Me.DataSet1.tblLaskut)
+        Me.cboLasku.DataSource = Me.TblLaskutBindingSource
 
         'yrityksen perustiedot
         SMTP = Me.DataSet1.tblYritys.Rows(0)("SMTP").ToString

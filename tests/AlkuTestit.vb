@@ -13,6 +13,5 @@ Public Class AlkuTestit
         Assert.Equal(3, LaskuRivi)
         Assert.Equal(2, MaNro)
         Assert.Equal("laine@example.com", Pää.txtMaSähköposti.Text)
-        Console.WriteLine("Datapolku=" & Datapolku)
     End Sub
 End Class
