@@ -4,6 +4,7 @@ Public Class frmMDIpää
         Me.TblYritysTableAdapter.Fill(Me.DataSet1.tblYritys)
         Me.TblAsiakkaatTableAdapter.Fill(Me.DataSet1.tblAsiakkaat)
         Me.TblLaskutTableAdapter.Fill(Me.DataSet1.tblLaskut)
+        'sidotaan vasta täytön jälkeen, jotta Mono näyttää valitun laskun numeron
         Me.cboLasku.DataSource = Me.TblLaskutBindingSource
 
         'yrityksen perustiedot
