@@ -55,26 +55,27 @@ Namespace DataSet1TableAdapters
         Public Property ClearBeforeFill() As Boolean
 
         Protected Function Täytä(ByVal table As DataTable, ByVal sql As String, ByVal ParamArray arvot() As Object) As Integer
-            Dim OleCmd As New OleDbCommand
-            OleCmd.CommandText = sql
-            OleCmd.Connection = New OleDbConnection(My.Settings.WelneVanConnectionString)
+            Dim OleDta As OleDbDataAdapter = Sovitin(sql)
             For Each arvo As Object In arvot
-                OleCmd.Parameters.AddWithValue("?", arvo)
+                OleDta.SelectCommand.Parameters.AddWithValue("?", arvo)
             Next
-            Dim OleDta As New OleDbDataAdapter
-            OleDta.SelectCommand = OleCmd
             If Me.ClearBeforeFill Then table.Clear()
             Return OleDta.Fill(table)
         End Function
 
         Protected Function Tallenna(ByVal table As DataTable, ByVal sql As String) As Integer
+            Dim OleDta As OleDbDataAdapter = Sovitin(sql)
+            Dim builder As New OleDbCommandBuilder(OleDta)
+            Return OleDta.Update(table)
+        End Function
+
+        Private Function Sovitin(ByVal sql As String) As OleDbDataAdapter
             Dim OleCmd As New OleDbCommand
             OleCmd.CommandText = sql
             OleCmd.Connection = New OleDbConnection(My.Settings.WelneVanConnectionString)
             Dim OleDta As New OleDbDataAdapter
             OleDta.SelectCommand = OleCmd
-            Dim builder As New OleDbCommandBuilder(OleDta)
-            Return OleDta.Update(table)
+            Return OleDta
         End Function
     End Class
 
@@ -129,12 +130,14 @@ Namespace DataSet1TableAdapters
     Public Class tblAsentajatTableAdapter
         Inherits TableAdapter
 
+        Private Const Kysely As String = "SELECT Tunnus FROM tblAsentajat"
+
         Public Function Fill(ByVal dataTable As DataTable) As Integer
-            Return Täytä(dataTable, "SELECT Tunnus FROM tblAsentajat")
+            Return Täytä(dataTable, Kysely)
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer
-            Return Tallenna(dataTable, "SELECT Tunnus FROM tblAsentajat")
+            Return Tallenna(dataTable, Kysely)
         End Function
     End Class
 
