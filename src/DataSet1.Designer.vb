@@ -66,6 +66,16 @@ Namespace DataSet1TableAdapters
         Protected Function Tallenna(ByVal table As DataTable, ByVal sql As String) As Integer
             Dim OleDta As OleDbDataAdapter = Sovitin(sql)
             Dim builder As New OleDbCommandBuilder(OleDta)
+            ' The database numbers a new row; without that number in the row, changing or deleting
+            ' the row before the next Fill finds nothing to change.
+            AddHandler OleDta.RowUpdated, Sub(sender, e)
+                                              If e.StatementType = StatementType.Insert AndAlso table.PrimaryKey(0).AutoIncrement Then
+                                                  Dim OleCmd As New OleDbCommand
+                                                  OleCmd.CommandText = "SELECT @@IDENTITY"
+                                                  OleCmd.Connection = OleDta.SelectCommand.Connection
+                                                  e.Row(table.PrimaryKey(0)) = OleCmd.ExecuteScalar()
+                                              End If
+                                          End Sub
             Return OleDta.Update(table)
         End Function
 

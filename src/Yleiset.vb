@@ -8,4 +8,15 @@ Module Yleiset
     Public Sähköposti As String
     Public Datapolku As String
 
+    ' Mono's grid adds a second, blank row when a new row of its list is committed; binding the grid
+    ' again, once the commit is done, drops that row.
+    Public Sub PudotaToinenRivi(ByVal taulukko As DataGridView, ByVal lista As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso taulukko.RowCount > lista.Count Then
+            taulukko.BeginInvoke(New MethodInvoker(Sub()
+                                                        taulukko.DataSource = Nothing
+                                                        taulukko.DataSource = lista
+                                                    End Sub))
+        End If
+    End Sub
+
 End Module

@@ -9,8 +9,14 @@ Public Class frmAsentajat
 
     End Sub
 
+    Private Sub TblAsentajatBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblAsentajatBindingSource.ListChanged
+        PudotaToinenRivi(Me.TblAsentajatDataGridView, Me.TblAsentajatBindingSource, e)
+    End Sub
+
     Private Sub frmAsentajat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Under Mono the grid shows rows filled after it is bound only once it is bound again.
+        ' Mono's grid stores blank rows from its own new row, or fails on it: rows are added with Add new.
+        Me.TblAsentajatDataGridView.AllowUserToAddRows = False
         Me.TblAsentajatDataGridView.DataSource = Nothing
         Me.TblAsentajatTableAdapter.Fill(Me.WelneVan2DataSet.tblAsentajat)
         Me.TblAsentajatDataGridView.DataSource = Me.TblAsentajatBindingSource

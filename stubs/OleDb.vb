@@ -1,7 +1,8 @@
 ' Stand-in for the OLE DB provider and the Access engine behind it, which can't be had here (Mono's
 ' System.Data.OleDb throws "not implemented"). It hands on to Mono.Data.Sqlite: the connection
 ' string's Data Source is a SQLite file (a relative path against the program's folder), parameters
-' bind by position as OLE DB binds them, and SQLite gets the Access functions year() and month().
+' bind by position as OLE DB binds them, SQLite gets the Access functions year() and month(), and
+' Access's @@IDENTITY is SQLite's last_insert_rowid().
 ' Only the members that the program calls are here.
 Imports System.Data.Common
 Imports System.Globalization
@@ -45,7 +46,7 @@ Namespace Global.System.Data.OleDb
                 Return Sqlite.CommandText
             End Get
             Set(ByVal value As String)
-                Sqlite.CommandText = value
+                Sqlite.CommandText = value.Replace("@@IDENTITY", "last_insert_rowid()")
             End Set
         End Property
 
@@ -76,6 +77,10 @@ Namespace Global.System.Data.OleDb
                 Sqlite.Connection = value.Sqlite
             End Set
         End Property
+
+        Public Function ExecuteScalar() As Object
+            Return Sqlite.ExecuteScalar()
+        End Function
     End Class
 
     Public Class OleDbParameterCollection
@@ -96,6 +101,12 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Friend ReadOnly Sqlite As New SqliteDataAdapter()
         Private _selectCommand As OleDbCommand
+
+        Public Event RowUpdated As EventHandler(Of RowUpdatedEventArgs)
+
+        Public Sub New()
+            AddHandler Sqlite.RowUpdated, Sub(sender, e) RaiseEvent RowUpdated(Me, e)
+        End Sub
 
         Public Property SelectCommand() As OleDbCommand
             Get

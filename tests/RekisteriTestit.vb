@@ -10,17 +10,25 @@ Public Class RekisteriTestit
         Dim taulukko As DataGridView = rekisteri.TblAsiakkaatDataGridView
         Assert.Equal("Muuttopalvelu Virtanen", taulukko(1, 0).Value)
 
+        taulukko.CurrentCell = taulukko(1, 2)
+        rekisteri.BindingNavigatorDeleteItem.PerformClick()
         rekisteri.BindingNavigatorAddNewItem.PerformClick()
-        taulukko.CurrentCell = taulukko(1, 3)
+        taulukko.CurrentCell = taulukko(1, 2)
         taulukko.CurrentCell.Value = "Uusi Asiakas"
         taulukko.CurrentCell = taulukko(7, 1)
         taulukko.CurrentCell.Value = "uusi@laine.fi"
+        rekisteri.SaveToolStripButton.PerformClick()
+
+        Application.DoEvents()
+        Assert.Equal(3, taulukko.RowCount)
+        Assert.Equal("1|Muuttopalvelu Virtanen|virtanen@example.com,2|Rakennus Laine Oy|uusi@laine.fi,4|Uusi Asiakas|",
+                     Rivit("SELECT Rivi, AsiakkaanNimi, Sähköpostiosoite FROM tblAsiakkaat ORDER BY Rivi"))
+
+        ' The customer just saved is deleted before the register is filled again.
         taulukko.CurrentCell = taulukko(1, 2)
         rekisteri.BindingNavigatorDeleteItem.PerformClick()
         rekisteri.SaveToolStripButton.PerformClick()
-
-        Assert.Equal("1|Muuttopalvelu Virtanen|virtanen@example.com,2|Rakennus Laine Oy|uusi@laine.fi,4|Uusi Asiakas|",
-                     Rivit("SELECT Rivi, AsiakkaanNimi, Sähköpostiosoite FROM tblAsiakkaat ORDER BY Rivi"))
+        Assert.Equal("1,2", Rivit("SELECT Rivi FROM tblAsiakkaat ORDER BY Rivi"))
     End Sub
 
     <Fact>
