@@ -13,8 +13,10 @@ Module Yleiset
     Public Sub PudotaToinenRivi(ByVal taulukko As DataGridView, ByVal lista As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso taulukko.RowCount > lista.Count Then
             taulukko.BeginInvoke(New MethodInvoker(Sub()
+                                                        Dim solu = taulukko.CurrentCellAddress
                                                         taulukko.DataSource = Nothing
                                                         taulukko.DataSource = lista
+                                                        If solu.Y >= 0 AndAlso solu.Y < taulukko.RowCount Then taulukko.CurrentCell = taulukko(solu.X, solu.Y)
                                                     End Sub))
         End If
     End Sub

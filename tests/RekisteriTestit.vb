@@ -16,6 +16,7 @@ Public Class RekisteriTestit
         taulukko.CurrentCell = taulukko(1, 2)
         taulukko.CurrentCell.Value = "Uusi Asiakas"
         taulukko.CurrentCell = taulukko(7, 1)
+        Application.DoEvents()
         taulukko.CurrentCell.Value = "uusi@laine.fi"
         rekisteri.SaveToolStripButton.PerformClick()
 
