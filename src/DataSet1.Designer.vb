@@ -38,6 +38,12 @@ Partial Public Class DataSet1
         End Get
     End Property
 
+    Public ReadOnly Property tblLaskunAutot() As DataTable
+        Get
+            Return Me.Tables("tblLaskunAutot")
+        End Get
+    End Property
+
     Public ReadOnly Property AsentajanTunnit() As DataTable
         Get
             Return Me.Tables("AsentajanTunnit")
@@ -116,6 +122,14 @@ Namespace DataSet1TableAdapters
 
         Public Function FillByLaskurivi(ByVal dataTable As DataTable, ByVal Laskurivi As Integer) As Integer
             Return Täytä(dataTable, "SELECT Rivi, Laskurivi, Pvm, Asentaja, Selite, Tunnit, Hinta_eur FROM tblTyöerittely WHERE Laskurivi = ?", Laskurivi)
+        End Function
+    End Class
+
+    Public Class tblLaskunAutotTableAdapter
+        Inherits TableAdapter
+
+        Public Function FillByLaskurivi(ByVal dataTable As DataTable, ByVal Laskurivi As Integer) As Integer
+            Return Täytä(dataTable, "SELECT Rivi, Laskurivi, Rekisterinumero FROM tblLaskunAutot WHERE Laskurivi = ?", Laskurivi)
         End Function
     End Class
 

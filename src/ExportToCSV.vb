@@ -34,9 +34,11 @@ Module ExportToCSV
                 builder = New StringBuilder
 
                 For Each col As DataColumn In table.Columns
-                    ' A DBNull value gives an empty field, so each line keeps the same field
-                    ' count.
-                    builder.Append(sep).Append(row(col.ColumnName))
+                    ' A DBNull value gives an empty field, and a value holding the separator, a quote
+                    ' or a line break is quoted, so each line keeps the same field count.
+                    Dim arvo As String = row(col.ColumnName).ToString()
+                    If arvo.IndexOfAny((sepChar & """" & vbCr & vbLf).ToCharArray()) >= 0 Then arvo = """" & arvo.Replace("""", """""") & """"
+                    builder.Append(sep).Append(arvo)
                     sep = sepChar
                 Next
                 writer.WriteLine(builder.ToString())

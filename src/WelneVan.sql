@@ -9,6 +9,7 @@ CREATE TABLE tblLaskut (Rivi INTEGER PRIMARY KEY AUTOINCREMENT, Laskunumero INTE
     Valmis BOOLEAN DEFAULT 0, Lisätiedot TEXT);
 CREATE TABLE tblTyöerittely (Rivi INTEGER PRIMARY KEY AUTOINCREMENT, Laskurivi INTEGER, Pvm DATE, Asentaja TEXT,
     Selite TEXT, Tunnit DOUBLE, Hinta_eur CURRENCY);
+CREATE TABLE tblLaskunAutot (Rivi INTEGER PRIMARY KEY AUTOINCREMENT, Laskurivi INTEGER, Rekisterinumero TEXT);
 
 INSERT INTO tblYritys VALUES ('Welne Van Oy', 'Satamatie 3', '20100', 'Turku', '02 123 4567', '1234567-8',
     'FI21 1234 5600 0007 85', 'laskutus@welnevan.fi', 'localhost');
@@ -31,3 +32,5 @@ INSERT INTO tblTyöerittely (Laskurivi, Pvm, Asentaja, Selite, Tunnit, Hinta_eur
 VALUES (1, date('now', 'start of month', '-1 month', '+3 days'), 'Matti', 'Muuttokuorma', 4, 161.29),
        (2, date('now', 'start of month', '-1 month', '+18 days'), 'Pekka', 'Tavarakuljetus', 6, 241.94),
        (3, date('now', 'start of month'), 'Matti', 'Kuljetus Raisioon', 2, 80.65);
+
+INSERT INTO tblLaskunAutot (Laskurivi, Rekisterinumero) VALUES (1, 'VAN-101'), (2, 'VAN-101'), (2, 'VAN-202'), (3, 'VAN-202');

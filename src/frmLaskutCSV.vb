@@ -37,9 +37,12 @@ Public Class frmLaskutCSV
             OleDta.SelectCommand = OleCmd
 
             OleCnn.Open()
-            OleDs = New DataSet
-            OleDta.Fill(OleDs, "Result")
-            OleCnn.Close()
+            Try
+                OleDs = New DataSet
+                OleDta.Fill(OleDs, "Result")
+            Finally
+                OleCnn.Close()
+            End Try
 
             savedlg.Title = "Tallenna CSV-tiedosto"
             savedlg.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)

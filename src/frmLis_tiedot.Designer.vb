@@ -30,6 +30,7 @@ Partial Class frmLisätiedot
         Me.WelneVan2DataSet = New WelneVan.DataSet1()
         Me.tblLaskunAutotBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.tblLaskutTableAdapter = New WelneVan.DataSet1TableAdapters.tblLaskutTableAdapter()
+        Me.tblLaskunAutotTableAdapter = New WelneVan.DataSet1TableAdapters.tblLaskunAutotTableAdapter()
         CType(Me.tblLaskutBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WelneVan2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tblLaskunAutotBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -62,10 +63,16 @@ Partial Class frmLisätiedot
         '
         'tblLaskunAutotBindingSource
         '
+        Me.tblLaskunAutotBindingSource.DataMember = "tblLaskunAutot"
+        Me.tblLaskunAutotBindingSource.DataSource = Me.WelneVan2DataSet
         '
         'tblLaskutTableAdapter
         '
         Me.tblLaskutTableAdapter.ClearBeforeFill = True
+        '
+        'tblLaskunAutotTableAdapter
+        '
+        Me.tblLaskunAutotTableAdapter.ClearBeforeFill = True
         '
         'frmLisätiedot
         '
@@ -86,4 +93,5 @@ Partial Class frmLisätiedot
     Friend WithEvents WelneVan2DataSet As WelneVan.DataSet1
     Friend WithEvents tblLaskutTableAdapter As WelneVan.DataSet1TableAdapters.tblLaskutTableAdapter
     Friend WithEvents tblLaskunAutotBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents tblLaskunAutotTableAdapter As WelneVan.DataSet1TableAdapters.tblLaskunAutotTableAdapter
 End Class

@@ -23,9 +23,9 @@ Public Class frmMail
             Exit Sub
         End If
 
+        Dim Mail As New MailMessage
+        Dim SmtpMail As New SmtpClient(SMTP)
         Try
-            Dim Mail As New MailMessage
-            Dim SmtpMail As New SmtpClient(SMTP)
             Dim Attachment As Attachment
 
             Cursor.Current = Cursors.WaitCursor
@@ -53,6 +53,11 @@ Public Class frmMail
             ' A malformed address, a missing attachment file or a server failure all end here; the
             ' dialog stays open so the fields can be corrected.
             MessageBox.Show(ex.Message, "OK_Button_Click")
+        Finally
+            ' Releases the attachment's file also when sending fails.
+            Mail.Attachments.Dispose()
+            Mail.Dispose()
+            SmtpMail.Dispose()
         End Try
 
     End Sub

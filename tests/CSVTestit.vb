@@ -7,6 +7,7 @@ Public Class CSVTestit
         ' An unfinished invoice of that month and a finished one of another month are left out.
         Aja("INSERT INTO tblLaskut (Laskunumero, Laskunpvm, OmRivi, MaRivi, Valmis) VALUES " &
             "(1004, date('now', 'start of month', '-1 month', '+9 days'), 1, 2, 0), (1005, date('now', 'start of month', '-2 months'), 1, 2, -1)")
+        Aja("UPDATE tblLaskut SET Maksutapa = '14 pv netto; 7 pv -2 %' WHERE Laskunumero = 1001")
         Dim polku As String = Path.Combine(Kansio, "kuukausi.csv")
         File.Delete(polku)
         Dim kuukausi As String = Nothing
@@ -35,7 +36,7 @@ Public Class CSVTestit
             Assert.Equal("Laskunpvm;Tilaaja;Maksaja;Alv;Yhteensa;Viitenumero;Erapvm;Laskunumero;Maksutapa", rivit(0))
             Assert.Equal(3, rivit.Length)
             Assert.Contains(";Rakennus Laine Oy;Muuttopalvelu Virtanen;", rivit.Single(Function(r) r.Contains(";1002;")))
-            Assert.Contains(rivit, Function(r) r.Contains(";1001;"))
+            Assert.Contains(rivit, Function(r) r.EndsWith(";1001;""14 pv netto; 7 pv -2 %"""))
 
             Dim viesti As String = palvelin.Viestit.Single()
             Assert.Contains("MAIL FROM:<laskutus@welnevan.fi>", viesti)

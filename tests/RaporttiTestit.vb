@@ -24,7 +24,9 @@ Public Class RaporttiTestit
         Pää.LisätiedotToolStripMenuItem.PerformClick()
         Dim raportti As String = WelneVan.My.MyProject.Forms.frmLisätiedot.ReportViewer1.Text
         Assert.Contains("Laskunumero: 1003 | Lisätiedot: Kesken.", raportti)
+        Assert.Contains("Rekisterinumero: VAN-202", raportti)
         Assert.DoesNotContain("Muutto", raportti)
+        Assert.DoesNotContain("VAN-101", raportti)
     End Sub
 
     <Fact>
