@@ -11,8 +11,7 @@ Public Class frmLaskutCSV
             Dim savedlg As New SaveFileDialog
             Dim polku As String
             Dim sql1 As String
-            Dim cnnStr As String = My.Settings.WelneVanConnectionString
-            OleCnn = New OleDbConnection(cnnStr)
+            OleCnn = New OleDbConnection(My.Settings.WelneVanConnectionString)
 
             sql1 = "SELECT     tblLaskut.Laskunpvm, tblAsiakkaat.AsiakkaanNimi AS Tilaaja,            " & _
                                     "tblAsiakkaat_1.AsiakkaanNimi AS Maksaja, tblLaskut.ALV_eur AS Alv,             " & _
@@ -52,7 +51,7 @@ Public Class frmLaskutCSV
             If savedlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
                 Exit Sub
             End If
-            polku = savedlg.FileName.ToString
+            polku = savedlg.FileName
 
             ExportToCSV.DataTable2CSV(OleDs.Tables("Result"), polku)
             ' Set after the file is written and before frmMailCSV opens.

@@ -68,7 +68,7 @@ Public Class frmMail
     End Sub
 
     Private Sub frmMail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtFrom.Text = Sähköposti.ToString
+        txtFrom.Text = Sähköposti
         txtTo.Text = frmMDIpää.txtMaSähköposti.Text
         txtHeader.Text = "Lasku"
         txtLiite.Text = Datapolku & "\Lasku_liite.pdf"
