@@ -8,9 +8,10 @@ Public MustInherit Class Testi
     Implements IDisposable
 
     Protected Shared ReadOnly Kansio As String = Path.GetDirectoryName(GetType(WelneVan.DataSet1).Assembly.Location)
+    Private Shared ReadOnly Tietokanta As String = Path.Combine(Kansio, "WelneVan.db")
 
     Protected Sub New()
-        File.Delete(Path.Combine(Kansio, "WelneVan.db"))
+        File.Delete(Tietokanta)
         Aja(File.ReadAllText(Path.Combine(Kansio, "WelneVan.sql")))
     End Sub
 
@@ -21,7 +22,7 @@ Public MustInherit Class Testi
     End Property
 
     Protected Shared Sub Aja(ByVal sql As String)
-        Using yhteys As New SqliteConnection("Data Source=" & Path.Combine(Kansio, "WelneVan.db")), komento As New SqliteCommand(sql, yhteys)
+        Using yhteys As New SqliteConnection("Data Source=" & Tietokanta), komento As New SqliteCommand(sql, yhteys)
             yhteys.Open()
             komento.ExecuteNonQuery()
         End Using
@@ -30,7 +31,7 @@ Public MustInherit Class Testi
     ' The query's rows, their fields joined with "|", the rows with ",".
     Protected Shared Function Rivit(ByVal sql As String) As String
         Dim tulos As New List(Of String)
-        Using yhteys As New SqliteConnection("Data Source=" & Path.Combine(Kansio, "WelneVan.db")), komento As New SqliteCommand(sql, yhteys)
+        Using yhteys As New SqliteConnection("Data Source=" & Tietokanta), komento As New SqliteCommand(sql, yhteys)
             yhteys.Open()
             Using lukija = komento.ExecuteReader()
                 While lukija.Read()
